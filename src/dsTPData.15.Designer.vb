@@ -1,0 +1,567 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class dsTPData
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class tblOvertimeRow
+        Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Rate3DayHours() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.Rate3DayHoursColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Rate3DayHours' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.Rate3DayHoursColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Rate3WeekEnable() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.Rate3WeekEnableColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Rate3WeekEnable' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.Rate3WeekEnableColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Rate3WeekHours() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.Rate3WeekHoursColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Rate3WeekHours' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.Rate3WeekHoursColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Rate3HolidayEnable() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.Rate3HolidayEnableColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Rate3HolidayEnable' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.Rate3HolidayEnableColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Rate3HolidayHours() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.Rate3HolidayHoursColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Rate3HolidayHours' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.Rate3HolidayHoursColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Rate37thDayEnable() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.Rate37thDayEnableColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Rate37thDayEnable' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.Rate37thDayEnableColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Rate37thDayHours() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.Rate37thDayHoursColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Rate37thDayHours' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.Rate37thDayHoursColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Rate36thDayEnable() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.Rate36thDayEnableColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Rate36thDayEnable' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.Rate36thDayEnableColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Rate36thDayHours() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.Rate36thDayHoursColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Rate36thDayHours' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.Rate36thDayHoursColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Rate3SatEnable() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.Rate3SatEnableColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Rate3SatEnable' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.Rate3SatEnableColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Rate3SatHours() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.Rate3SatHoursColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Rate3SatHours' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.Rate3SatHoursColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Rate3SunEnable() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.Rate3SunEnableColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Rate3SunEnable' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.Rate3SunEnableColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Rate3SunHours() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.Rate3SunHoursColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Rate3SunHours' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.Rate3SunHoursColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayDate1() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayDate1Column),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayDate1' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayDate1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayRate1() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayRate1Column),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayRate1' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayRate1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayHours1() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayHours1Column),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayHours1' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayHours1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayComment1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayComment1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayComment1' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayComment1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayDate2() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayDate2Column),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayDate2' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayDate2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayRate2() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayRate2Column),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayRate2' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayRate2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayHours2() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayHours2Column),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayHours2' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayHours2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayComment2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayComment2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayComment2' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayComment2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayDate3() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayDate3Column),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayDate3' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayDate3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayRate3() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayRate3Column),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayRate3' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayRate3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayHours3() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayHours3Column),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayHours3' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayHours3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayComment3() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayComment3Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayComment3' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayComment3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayDate4() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayDate4Column),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayDate4' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayDate4Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayRate4() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayRate4Column),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayRate4' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayRate4Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayHours4() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayHours4Column),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayHours4' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayHours4Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayComment4() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayComment4Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayComment4' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayComment4Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayDate5() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayDate5Column),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayDate5' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayDate5Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayRate5() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayRate5Column),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayRate5' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayRate5Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayHours5() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayHours5Column),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayHours5' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayHours5Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayComment5() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayComment5Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayComment5' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayComment5Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayDate6() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayDate6Column),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayDate6' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayDate6Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayRate6() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayRate6Column),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayRate6' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayRate6Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayHours6() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayHours6Column),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayHours6' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayHours6Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayComment6() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayComment6Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayComment6' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayComment6Column) = value
+            End Set
+        End Property
+        
+    End Class
+    
+End Class

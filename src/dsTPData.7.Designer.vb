@@ -1,0 +1,530 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class dsTPData
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class tblProfileDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ActiveColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnActive
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ProfileTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProfileType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property IDEnableColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIDEnable
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PINColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPIN
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PINEnableColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPINEnable
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property AutoLunchColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAutoLunch
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property AutoLunchTimeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAutoLunchTime
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ForcedInOutColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnForcedInOut
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SnapToEnableColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSnapToEnable
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property OnTimeEnableColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOnTimeEnable
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property AltIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAltID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TitleColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTitle
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DateStartColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDateStart
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DateEndColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDateEnd
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PayRateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPayRate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property QuickbooksIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQuickbooksID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ptrCompanyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnptrCompany
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ptrShiftColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnptrShift
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ptrDepartmentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnptrDepartment
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ptrPayTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnptrPayType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ptrHolidayColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnptrHoliday
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ptrLocationColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnptrLocation
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Prompt1EnableColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPrompt1Enable
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ptrJob1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnptrJob1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DeptChangeEnableColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDeptChangeEnable
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ShiftChangeEnableColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShiftChangeEnable
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KeyCodeEnableColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKeyCodeEnable
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KeyCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKeyCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DeletedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDeleted
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ExceptionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnException
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As tblProfileRow
+            Get
+                Return CType(Me.Rows(index),tblProfileRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event tblProfileRowChanging As tblProfileRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event tblProfileRowChanged As tblProfileRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event tblProfileRowDeleting As tblProfileRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event tblProfileRowDeleted As tblProfileRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Sub AddtblProfileRow(ByVal row As tblProfileRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Function AddtblProfileRow( _
+                    ByVal idxProfile As Double,  _
+                    ByVal ptrPerson As Double,  _
+                    ByVal UserID As Integer,  _
+                    ByVal NameDisplay As String,  _
+                    ByVal NameLong As String,  _
+                    ByVal iButton As String,  _
+                    ByVal iButtonFamily As String,  _
+                    ByVal iButtonCS As String,  _
+                    ByVal iButtonColor As String,  _
+                    ByVal Active As Boolean,  _
+                    ByVal ProfileType As Short,  _
+                    ByVal IDEnable As Boolean,  _
+                    ByVal PIN As Integer,  _
+                    ByVal PINEnable As Boolean,  _
+                    ByVal AutoLunch As Boolean,  _
+                    ByVal AutoLunchTime As Integer,  _
+                    ByVal ForcedInOut As Boolean,  _
+                    ByVal SnapToEnable As Boolean,  _
+                    ByVal OnTimeEnable As Boolean,  _
+                    ByVal AltID As String,  _
+                    ByVal Title As String,  _
+                    ByVal DateStart As Date,  _
+                    ByVal DateEnd As Date,  _
+                    ByVal PayRate As Decimal,  _
+                    ByVal QuickbooksID As String,  _
+                    ByVal parenttblCompanyRowBytblCompanytblProfile As tblCompanyRow,  _
+                    ByVal parenttblShiftRowBytblShifttblProfile As tblShiftRow,  _
+                    ByVal parenttblDepartmentRowBytblDepartmenttblProfile As tblDepartmentRow,  _
+                    ByVal parenttblPayTypeRowBytblPayTypetblProfile As tblPayTypeRow,  _
+                    ByVal parenttblHolidaysRowBytblHolidaystblProfile As tblHolidaysRow,  _
+                    ByVal ptrLocation As Double,  _
+                    ByVal Prompt1Enable As Boolean,  _
+                    ByVal ptrJob1 As Double,  _
+                    ByVal DeptChangeEnable As Boolean,  _
+                    ByVal ShiftChangeEnable As Boolean,  _
+                    ByVal KeyCodeEnable As Boolean,  _
+                    ByVal KeyCode As String,  _
+                    ByVal Deleted As Boolean,  _
+                    ByVal Exception As Boolean) As tblProfileRow
+            Dim rowtblProfileRow As tblProfileRow = CType(Me.NewRow,tblProfileRow)
+            Dim columnValuesArray() As Object = New Object() {idxProfile, ptrPerson, UserID, NameDisplay, NameLong, iButton, iButtonFamily, iButtonCS, iButtonColor, Active, ProfileType, IDEnable, PIN, PINEnable, AutoLunch, AutoLunchTime, ForcedInOut, SnapToEnable, OnTimeEnable, AltID, Title, DateStart, DateEnd, PayRate, QuickbooksID, Nothing, Nothing, Nothing, Nothing, Nothing, ptrLocation, Prompt1Enable, ptrJob1, DeptChangeEnable, ShiftChangeEnable, KeyCodeEnable, KeyCode, Deleted, Exception}
+            If (Not (parenttblCompanyRowBytblCompanytblProfile) Is Nothing) Then
+                columnValuesArray(25) = parenttblCompanyRowBytblCompanytblProfile(0)
+            End If
+            If (Not (parenttblShiftRowBytblShifttblProfile) Is Nothing) Then
+                columnValuesArray(26) = parenttblShiftRowBytblShifttblProfile(0)
+            End If
+            If (Not (parenttblDepartmentRowBytblDepartmenttblProfile) Is Nothing) Then
+                columnValuesArray(27) = parenttblDepartmentRowBytblDepartmenttblProfile(0)
+            End If
+            If (Not (parenttblPayTypeRowBytblPayTypetblProfile) Is Nothing) Then
+                columnValuesArray(28) = parenttblPayTypeRowBytblPayTypetblProfile(0)
+            End If
+            If (Not (parenttblHolidaysRowBytblHolidaystblProfile) Is Nothing) Then
+                columnValuesArray(29) = parenttblHolidaysRowBytblHolidaystblProfile(0)
+            End If
+            rowtblProfileRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowtblProfileRow)
+            Return rowtblProfileRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function FindByidxProfile(ByVal idxProfile As Double) As tblProfileRow
+            Return CType(Me.Rows.Find(New Object() {idxProfile}),tblProfileRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As tblProfileDataTable = CType(MyBase.Clone,tblProfileDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New tblProfileDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnidxProfile = MyBase.Columns("idxProfile")
+            Me.columnptrPerson = MyBase.Columns("ptrPerson")
+            Me.columnUserID = MyBase.Columns("UserID")
+            Me.columnNameDisplay = MyBase.Columns("NameDisplay")
+            Me.columnNameLong = MyBase.Columns("NameLong")
+            Me.columniButton = MyBase.Columns("iButton")
+            Me.columniButtonFamily = MyBase.Columns("iButtonFamily")
+            Me.columniButtonCS = MyBase.Columns("iButtonCS")
+            Me.columniButtonColor = MyBase.Columns("iButtonColor")
+            Me.columnActive = MyBase.Columns("Active")
+            Me.columnProfileType = MyBase.Columns("ProfileType")
+            Me.columnIDEnable = MyBase.Columns("IDEnable")
+            Me.columnPIN = MyBase.Columns("PIN")
+            Me.columnPINEnable = MyBase.Columns("PINEnable")
+            Me.columnAutoLunch = MyBase.Columns("AutoLunch")
+            Me.columnAutoLunchTime = MyBase.Columns("AutoLunchTime")
+            Me.columnForcedInOut = MyBase.Columns("ForcedInOut")
+            Me.columnSnapToEnable = MyBase.Columns("SnapToEnable")
+            Me.columnOnTimeEnable = MyBase.Columns("OnTimeEnable")
+            Me.columnAltID = MyBase.Columns("AltID")
+            Me.columnTitle = MyBase.Columns("Title")
+            Me.columnDateStart = MyBase.Columns("DateStart")
+            Me.columnDateEnd = MyBase.Columns("DateEnd")
+            Me.columnPayRate = MyBase.Columns("PayRate")
+            Me.columnQuickbooksID = MyBase.Columns("QuickbooksID")
+            Me.columnptrCompany = MyBase.Columns("ptrCompany")
+            Me.columnptrShift = MyBase.Columns("ptrShift")
+            Me.columnptrDepartment = MyBase.Columns("ptrDepartment")
+            Me.columnptrPayType = MyBase.Columns("ptrPayType")
+            Me.columnptrHoliday = MyBase.Columns("ptrHoliday")
+            Me.columnptrLocation = MyBase.Columns("ptrLocation")
+            Me.columnPrompt1Enable = MyBase.Columns("Prompt1Enable")
+            Me.columnptrJob1 = MyBase.Columns("ptrJob1")
+            Me.columnDeptChangeEnable = MyBase.Columns("DeptChangeEnable")
+            Me.columnShiftChangeEnable = MyBase.Columns("ShiftChangeEnable")
+            Me.columnKeyCodeEnable = MyBase.Columns("KeyCodeEnable")
+            Me.columnKeyCode = MyBase.Columns("KeyCode")
+            Me.columnDeleted = MyBase.Columns("Deleted")
+            Me.columnException = MyBase.Columns("Exception")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnidxProfile = New Global.System.Data.DataColumn("idxProfile", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnidxProfile)
+            Me.columnptrPerson = New Global.System.Data.DataColumn("ptrPerson", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnptrPerson)
+            Me.columnUserID = New Global.System.Data.DataColumn("UserID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUserID)
+            Me.columnNameDisplay = New Global.System.Data.DataColumn("NameDisplay", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNameDisplay)
+            Me.columnNameLong = New Global.System.Data.DataColumn("NameLong", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNameLong)
+            Me.columniButton = New Global.System.Data.DataColumn("iButton", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columniButton)
+            Me.columniButtonFamily = New Global.System.Data.DataColumn("iButtonFamily", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columniButtonFamily)
+            Me.columniButtonCS = New Global.System.Data.DataColumn("iButtonCS", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columniButtonCS)
+            Me.columniButtonColor = New Global.System.Data.DataColumn("iButtonColor", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columniButtonColor)
+            Me.columnActive = New Global.System.Data.DataColumn("Active", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnActive)
+            Me.columnProfileType = New Global.System.Data.DataColumn("ProfileType", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnProfileType)
+            Me.columnIDEnable = New Global.System.Data.DataColumn("IDEnable", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIDEnable)
+            Me.columnPIN = New Global.System.Data.DataColumn("PIN", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPIN)
+            Me.columnPINEnable = New Global.System.Data.DataColumn("PINEnable", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPINEnable)
+            Me.columnAutoLunch = New Global.System.Data.DataColumn("AutoLunch", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAutoLunch)
+            Me.columnAutoLunchTime = New Global.System.Data.DataColumn("AutoLunchTime", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAutoLunchTime)
+            Me.columnForcedInOut = New Global.System.Data.DataColumn("ForcedInOut", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnForcedInOut)
+            Me.columnSnapToEnable = New Global.System.Data.DataColumn("SnapToEnable", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSnapToEnable)
+            Me.columnOnTimeEnable = New Global.System.Data.DataColumn("OnTimeEnable", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOnTimeEnable)
+            Me.columnAltID = New Global.System.Data.DataColumn("AltID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAltID)
+            Me.columnTitle = New Global.System.Data.DataColumn("Title", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTitle)
+            Me.columnDateStart = New Global.System.Data.DataColumn("DateStart", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDateStart)
+            Me.columnDateEnd = New Global.System.Data.DataColumn("DateEnd", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDateEnd)
+            Me.columnPayRate = New Global.System.Data.DataColumn("PayRate", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPayRate)
+            Me.columnQuickbooksID = New Global.System.Data.DataColumn("QuickbooksID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQuickbooksID)
+            Me.columnptrCompany = New Global.System.Data.DataColumn("ptrCompany", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnptrCompany)
+            Me.columnptrShift = New Global.System.Data.DataColumn("ptrShift", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnptrShift)
+            Me.columnptrDepartment = New Global.System.Data.DataColumn("ptrDepartment", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnptrDepartment)
+            Me.columnptrPayType = New Global.System.Data.DataColumn("ptrPayType", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnptrPayType)
+            Me.columnptrHoliday = New Global.System.Data.DataColumn("ptrHoliday", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnptrHoliday)
+            Me.columnptrLocation = New Global.System.Data.DataColumn("ptrLocation", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnptrLocation)
+            Me.columnPrompt1Enable = New Global.System.Data.DataColumn("Prompt1Enable", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPrompt1Enable)
+            Me.columnptrJob1 = New Global.System.Data.DataColumn("ptrJob1", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnptrJob1)
+            Me.columnDeptChangeEnable = New Global.System.Data.DataColumn("DeptChangeEnable", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDeptChangeEnable)
+            Me.columnShiftChangeEnable = New Global.System.Data.DataColumn("ShiftChangeEnable", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShiftChangeEnable)
+            Me.columnKeyCodeEnable = New Global.System.Data.DataColumn("KeyCodeEnable", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKeyCodeEnable)
+            Me.columnKeyCode = New Global.System.Data.DataColumn("KeyCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKeyCode)
+            Me.columnDeleted = New Global.System.Data.DataColumn("Deleted", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDeleted)
+            Me.columnException = New Global.System.Data.DataColumn("Exception", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnException)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidxProfile}, true))
+            Me.columnidxProfile.AllowDBNull = false
+            Me.columnidxProfile.Unique = true
+            Me.columnNameDisplay.MaxLength = 15
+            Me.columnNameLong.MaxLength = 75
+            Me.columniButton.MaxLength = 16
+            Me.columniButtonFamily.MaxLength = 2
+            Me.columniButtonCS.MaxLength = 2
+            Me.columniButtonColor.MaxLength = 15
+            Me.columnAltID.MaxLength = 20
+            Me.columnTitle.MaxLength = 20
+            Me.columnQuickbooksID.MaxLength = 30
+            Me.columnKeyCode.MaxLength = 10
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function NewtblProfileRow() As tblProfileRow
+            Return CType(Me.NewRow,tblProfileRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New tblProfileRow(builder)
+        End Function
+        
+    End Class
+    
+End Class
