@@ -1,6 +1,6 @@
 Option Strict Off
 Option Explicit On
-Module tpASCIIFileMod
+Public Module tpASCIIFileMod
 
 	'Employee Record Fields:
 	Private tpEmpFieldLengths() As Integer = {4, 1, 15, 16, 3, 12, 4, 1, 1, 1, 1, 1, 1, 1, 1, 4, 2, 1, 1, 1, 6}
@@ -16,6 +16,7 @@ Module tpASCIIFileMod
 		Dim Rec() As String = Split(tpReadFile(FileName), vbCrLf)
 		Rec(RN) = tpCreateEmpIntRec(ER)
 		Call tpWriteFile(FileName, Rec)
+		tpPutEmpRec = True
 
 	End Function
 
@@ -252,7 +253,8 @@ Module tpASCIIFileMod
 		Dim AccCount As Integer
 		Dim Acc_Mins As Integer
 
-		Dim BR As New System.IO.BinaryReader(System.IO.File.OpenRead(FileName))
+		' PeekChar decodes a character: a one-byte encoding lets it pass every byte value.
+		Dim BR As New System.IO.BinaryReader(System.IO.File.OpenRead(FileName), System.Text.Encoding.GetEncoding(28591))
 
 		RN = RN - 2
 
@@ -462,17 +464,67 @@ Module tpASCIIFileMod
 		' tpFillTransRec.
 		Rec(RN) = Trans.ID & Trans.Status & Trans.Name & Trans.DateStr & Trans.Time & Trans.Type & Trans.OnTime & Trans.Dept & Trans.Shift & Trans.Company & Trans.Snap_To
 
-		' Writes every element with the system ANSI code page.
+		' Writes every record with the system ANSI code page, each ended by CrLf; the empty
+		' element after the final CrLf is not a record.
 		sw = New System.IO.StreamWriter(FileName, False, System.Text.Encoding.Default)
+		sw.NewLine = vbCrLf
 		For i = 0 To Rec.GetUpperBound(0)
-			sw.WriteLine(Rec(i))
+			If i < Rec.GetUpperBound(0) Or Rec(i) <> "" Then sw.WriteLine(Rec(i))
 		Next
 		sw.Close()
+		tpPutTrans = True
 
 	End Function
 
 	Public Sub tpWriteSetupFile()
 
+		Dim FileName As String = tpCommonMod.tpDataPath.Root & "\Setup.int"
+		Dim Lines() As String
+
+		' Writes the lines that tpReadSetupFile reads, in its forms (a flag is a number, 0 for
+		' off), and keeps the file's other lines. The last element is the empty text after the
+		' final CrLf, which tpWriteFile leaves out.
+		Lines = Split(tpReadFile(FileName), vbCrLf)
+		If Lines.GetUpperBound(0) < 23 Then
+			ReDim Preserve Lines(23)
+		End If
+
+		'Line 5 is AMPM
+		If tpCommonMod.tpSys.AmPm Then
+			Lines(4) = "#TRUE#"
+		Else
+			Lines(4) = "#FALSE#"
+		End If
+
+		With tpCommonMod.tpSys
+			'line 9 is roundmins, round value
+			Lines(8) = """" & .Round_Minutes & """," & .Round_Value
+			'line 12 is autolunch
+			Lines(11) = """" & .AutoLunchHours & """"
+			'line 13 is excess minutes
+			Lines(12) = """" & .ExcessMinutes & """"
+			'line 15 is forced before, forced after
+			Lines(14) = """" & .Forced_Before & """,""" & .Forced_After & """"
+			'line 23 is ignore transactions
+			If .Ignore_Enable Then
+				Lines(22) = """Y"",""" & .Ignore_Time & """"
+			Else
+				Lines(22) = """N"",""" & .Ignore_Time & """"
+			End If
+		End With
+
+		'line 20 is On Time
+		With tpCommonMod.tpOnTime
+			Lines(19) = CInt(.InEarly) & "," & .InEarlyTime & "," & CInt(.InLate) & "," & .InLateTime & "," & CInt(.OutEarly) & "," & .OutEarlyTime & "," & CInt(.OutLate) & "," & .OutLateTime
+		End With
+
+		'lines 21 - 22 are Snap To
+		With tpCommonMod.tpSnapTo
+			Lines(20) = CInt(.InBefore) & "," & .InBeforeTime & "," & CInt(.InAfter) & "," & .InAfterTime & "," & CInt(.OutBefore) & "," & .OutBeforeTime & "," & CInt(.OutAfter) & "," & .OutAfterTime
+			Lines(21) = CInt(.LunchInBefore) & "," & .LunchInBeforeTime & "," & CInt(.LunchInAfter) & "," & .LunchInAfterTime & "," & CInt(.LunchOutBefore) & "," & .LunchOutBeforeTime & "," & CInt(.LunchOutAfter) & "," & .LunchOutAfterTime
+		End With
+
+		Call tpWriteFile(FileName, Lines)
 
 	End Sub
 
