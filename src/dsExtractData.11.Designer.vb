@@ -4,10 +4,76 @@ Option Explicit On
 Partial Public Class dsExtractData
     Inherits Global.System.Data.DataSet
     
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
     Partial Public Class tblDepartmentRow
         Inherits Global.System.Data.DataRow
         
         Private tabletblDepartment As tblDepartmentDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tabletblDepartment = CType(Me.Table,tblDepartmentDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property idxDepartment() As Double
+            Get
+                Return CType(Me(Me.tabletblDepartment.idxDepartmentColumn),Double)
+            End Get
+            Set
+                Me(Me.tabletblDepartment.idxDepartmentColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NameDepartment() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblDepartment.NameDepartmentColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NameDepartment' in table 'tblDepartment' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblDepartment.NameDepartmentColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property SortPriority() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblDepartment.SortPriorityColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SortPriority' in table 'tblDepartment' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblDepartment.SortPriorityColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Deleted() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblDepartment.DeletedColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Deleted' in table 'tblDepartment' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblDepartment.DeletedColumn) = value
+            End Set
+        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -581,6 +647,171 @@ Partial Public Class dsExtractData
             End Get
             Set
                 Me(Me.tabletblHolidays.Date11HoursColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Date12Hours() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblHolidays.Date12HoursColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Date12Hours' in table 'tblHolidays' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblHolidays.Date12HoursColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Date13Hours() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblHolidays.Date13HoursColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Date13Hours' in table 'tblHolidays' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblHolidays.Date13HoursColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Date14Hours() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblHolidays.Date14HoursColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Date14Hours' in table 'tblHolidays' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblHolidays.Date14HoursColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Date15Hours() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblHolidays.Date15HoursColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Date15Hours' in table 'tblHolidays' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblHolidays.Date15HoursColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Date16Hours() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblHolidays.Date16HoursColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Date16Hours' in table 'tblHolidays' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblHolidays.Date16HoursColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Date17Hours() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblHolidays.Date17HoursColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Date17Hours' in table 'tblHolidays' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblHolidays.Date17HoursColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Date18Hours() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblHolidays.Date18HoursColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Date18Hours' in table 'tblHolidays' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblHolidays.Date18HoursColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Date19Hours() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblHolidays.Date19HoursColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Date19Hours' in table 'tblHolidays' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblHolidays.Date19HoursColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Date20Hours() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblHolidays.Date20HoursColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Date20Hours' in table 'tblHolidays' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblHolidays.Date20HoursColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property BirthdayHours() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblHolidays.BirthdayHoursColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BirthdayHours' in table 'tblHolidays' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblHolidays.BirthdayHoursColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property SortPriority() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblHolidays.SortPriorityColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SortPriority' in table 'tblHolidays' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblHolidays.SortPriorityColumn) = value
             End Set
         End Property
         

@@ -448,6 +448,629 @@ Partial Public Class dsExtractData
             Me.Rows.Remove(row)
         End Sub
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As dsExtractData = New dsExtractData()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "tblPayTypeDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+        
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class tblProfileDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        Private columnidxProfile As Global.System.Data.DataColumn
+        
+        Private columnptrPerson As Global.System.Data.DataColumn
+        
+        Private columnUserID As Global.System.Data.DataColumn
+        
+        Private columnNameDisplay As Global.System.Data.DataColumn
+        
+        Private columnNameLong As Global.System.Data.DataColumn
+        
+        Private columniButton As Global.System.Data.DataColumn
+        
+        Private columniButtonFamily As Global.System.Data.DataColumn
+        
+        Private columniButtonCS As Global.System.Data.DataColumn
+        
+        Private columniButtonColor As Global.System.Data.DataColumn
+        
+        Private columnActive As Global.System.Data.DataColumn
+        
+        Private columnProfileType As Global.System.Data.DataColumn
+        
+        Private columnIDEnable As Global.System.Data.DataColumn
+        
+        Private columnPIN As Global.System.Data.DataColumn
+        
+        Private columnPINEnable As Global.System.Data.DataColumn
+        
+        Private columnAutoLunch As Global.System.Data.DataColumn
+        
+        Private columnAutoLunchTime As Global.System.Data.DataColumn
+        
+        Private columnForcedInOut As Global.System.Data.DataColumn
+        
+        Private columnSnapToEnable As Global.System.Data.DataColumn
+        
+        Private columnOnTimeEnable As Global.System.Data.DataColumn
+        
+        Private columnAltID As Global.System.Data.DataColumn
+        
+        Private columnTitle As Global.System.Data.DataColumn
+        
+        Private columnDateStart As Global.System.Data.DataColumn
+        
+        Private columnDateEnd As Global.System.Data.DataColumn
+        
+        Private columnPayRate As Global.System.Data.DataColumn
+        
+        Private columnQuickbooksID As Global.System.Data.DataColumn
+        
+        Private columnptrCompany As Global.System.Data.DataColumn
+        
+        Private columnptrShift As Global.System.Data.DataColumn
+        
+        Private columnptrDepartment As Global.System.Data.DataColumn
+        
+        Private columnptrPayType As Global.System.Data.DataColumn
+        
+        Private columnptrHoliday As Global.System.Data.DataColumn
+        
+        Private columnptrLocation As Global.System.Data.DataColumn
+        
+        Private columnPrompt1Enable As Global.System.Data.DataColumn
+        
+        Private columnptrJob1 As Global.System.Data.DataColumn
+        
+        Private columnDeptChangeEnable As Global.System.Data.DataColumn
+        
+        Private columnShiftChangeEnable As Global.System.Data.DataColumn
+        
+        Private columnKeyCodeEnable As Global.System.Data.DataColumn
+        
+        Private columnKeyCode As Global.System.Data.DataColumn
+        
+        Private columnDeleted As Global.System.Data.DataColumn
+        
+        Private columnException As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tblProfile"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property idxProfileColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnidxProfile
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ptrPersonColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnptrPerson
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property NameDisplayColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNameDisplay
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property NameLongColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNameLong
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property iButtonColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columniButton
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property iButtonFamilyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columniButtonFamily
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property iButtonCSColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columniButtonCS
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property iButtonColorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columniButtonColor
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ActiveColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnActive
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ProfileTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProfileType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property IDEnableColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIDEnable
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PINColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPIN
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PINEnableColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPINEnable
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property AutoLunchColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAutoLunch
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property AutoLunchTimeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAutoLunchTime
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ForcedInOutColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnForcedInOut
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SnapToEnableColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSnapToEnable
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property OnTimeEnableColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOnTimeEnable
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property AltIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAltID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TitleColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTitle
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DateStartColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDateStart
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DateEndColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDateEnd
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PayRateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPayRate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property QuickbooksIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQuickbooksID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ptrCompanyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnptrCompany
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ptrShiftColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnptrShift
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ptrDepartmentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnptrDepartment
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ptrPayTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnptrPayType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ptrHolidayColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnptrHoliday
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ptrLocationColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnptrLocation
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Prompt1EnableColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPrompt1Enable
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ptrJob1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnptrJob1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DeptChangeEnableColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDeptChangeEnable
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ShiftChangeEnableColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShiftChangeEnable
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KeyCodeEnableColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKeyCodeEnable
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KeyCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKeyCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DeletedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDeleted
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ExceptionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnException
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As tblProfileRow
+            Get
+                Return CType(Me.Rows(index),tblProfileRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event tblProfileRowChanging As tblProfileRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event tblProfileRowChanged As tblProfileRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event tblProfileRowDeleting As tblProfileRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event tblProfileRowDeleted As tblProfileRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Sub AddtblProfileRow(ByVal row As tblProfileRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Function AddtblProfileRow( _
+                    ByVal idxProfile As Double,  _
+                    ByVal ptrPerson As Double,  _
+                    ByVal UserID As Integer,  _
+                    ByVal NameDisplay As String,  _
+                    ByVal NameLong As String,  _
+                    ByVal iButton As String,  _
+                    ByVal iButtonFamily As String,  _
+                    ByVal iButtonCS As String,  _
+                    ByVal iButtonColor As String,  _
+                    ByVal Active As Boolean,  _
+                    ByVal ProfileType As Short,  _
+                    ByVal IDEnable As Boolean,  _
+                    ByVal PIN As Integer,  _
+                    ByVal PINEnable As Boolean,  _
+                    ByVal AutoLunch As Boolean,  _
+                    ByVal AutoLunchTime As Integer,  _
+                    ByVal ForcedInOut As Boolean,  _
+                    ByVal SnapToEnable As Boolean,  _
+                    ByVal OnTimeEnable As Boolean,  _
+                    ByVal AltID As String,  _
+                    ByVal Title As String,  _
+                    ByVal DateStart As Date,  _
+                    ByVal DateEnd As Date,  _
+                    ByVal PayRate As Decimal,  _
+                    ByVal QuickbooksID As String,  _
+                    ByVal parenttblCompanyRowBytblCompanytblProfile As tblCompanyRow,  _
+                    ByVal parenttblShiftRowBytblShifttblProfile As tblShiftRow,  _
+                    ByVal parenttblDepartmentRowBytblDepartmenttblProfile As tblDepartmentRow,  _
+                    ByVal parenttblPayTypeRowBytblPayTypetblProfile As tblPayTypeRow,  _
+                    ByVal parenttblHolidaysRowBytblHolidaystblProfile As tblHolidaysRow,  _
+                    ByVal parenttblLocationRowBytblLocationtblProfile As tblLocationRow,  _
+                    ByVal Prompt1Enable As Boolean,  _
+                    ByVal ptrJob1 As Double,  _
+                    ByVal DeptChangeEnable As Boolean,  _
+                    ByVal ShiftChangeEnable As Boolean,  _
+                    ByVal KeyCodeEnable As Boolean,  _
+                    ByVal KeyCode As String,  _
+                    ByVal Deleted As Boolean,  _
+                    ByVal Exception As Boolean) As tblProfileRow
+            Dim rowtblProfileRow As tblProfileRow = CType(Me.NewRow,tblProfileRow)
+            Dim columnValuesArray() As Object = New Object() {idxProfile, ptrPerson, UserID, NameDisplay, NameLong, iButton, iButtonFamily, iButtonCS, iButtonColor, Active, ProfileType, IDEnable, PIN, PINEnable, AutoLunch, AutoLunchTime, ForcedInOut, SnapToEnable, OnTimeEnable, AltID, Title, DateStart, DateEnd, PayRate, QuickbooksID, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Prompt1Enable, ptrJob1, DeptChangeEnable, ShiftChangeEnable, KeyCodeEnable, KeyCode, Deleted, Exception}
+            If (Not (parenttblCompanyRowBytblCompanytblProfile) Is Nothing) Then
+                columnValuesArray(25) = parenttblCompanyRowBytblCompanytblProfile(0)
+            End If
+            If (Not (parenttblShiftRowBytblShifttblProfile) Is Nothing) Then
+                columnValuesArray(26) = parenttblShiftRowBytblShifttblProfile(0)
+            End If
+            If (Not (parenttblDepartmentRowBytblDepartmenttblProfile) Is Nothing) Then
+                columnValuesArray(27) = parenttblDepartmentRowBytblDepartmenttblProfile(0)
+            End If
+            If (Not (parenttblPayTypeRowBytblPayTypetblProfile) Is Nothing) Then
+                columnValuesArray(28) = parenttblPayTypeRowBytblPayTypetblProfile(0)
+            End If
+            If (Not (parenttblHolidaysRowBytblHolidaystblProfile) Is Nothing) Then
+                columnValuesArray(29) = parenttblHolidaysRowBytblHolidaystblProfile(0)
+            End If
+            If (Not (parenttblLocationRowBytblLocationtblProfile) Is Nothing) Then
+                columnValuesArray(30) = parenttblLocationRowBytblLocationtblProfile(0)
+            End If
+            rowtblProfileRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowtblProfileRow)
+            Return rowtblProfileRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function FindByidxProfile(ByVal idxProfile As Double) As tblProfileRow
+            Return CType(Me.Rows.Find(New Object() {idxProfile}),tblProfileRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As tblProfileDataTable = CType(MyBase.Clone,tblProfileDataTable)
+            cln.InitVars
+            Return cln
+        End Function
     End Class
     
 End Class

@@ -488,4 +488,641 @@ Partial Public Class dsTPData
         End Function
     End Class
     
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class tblTransactionsDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        Private columnidxTransaction As Global.System.Data.DataColumn
+        
+        Private columnptrProfile As Global.System.Data.DataColumn
+        
+        Private columnStatus As Global.System.Data.DataColumn
+        
+        Private columnTransDate As Global.System.Data.DataColumn
+        
+        Private columnCalcAsTransDate As Global.System.Data.DataColumn
+        
+        Private columnOnTimeStatus As Global.System.Data.DataColumn
+        
+        Private columnOnTimeAmount As Global.System.Data.DataColumn
+        
+        Private columnSnapped As Global.System.Data.DataColumn
+        
+        Private columnTransType As Global.System.Data.DataColumn
+        
+        Private columnAutoLunchValue As Global.System.Data.DataColumn
+        
+        Private columnptrDepartment As Global.System.Data.DataColumn
+        
+        Private columnptrShift As Global.System.Data.DataColumn
+        
+        Private columnptrLocation As Global.System.Data.DataColumn
+        
+        Private columnptrCompany As Global.System.Data.DataColumn
+        
+        Private columnTransTotal As Global.System.Data.DataColumn
+        
+        Private columnOutTransTotal As Global.System.Data.DataColumn
+        
+        Private columnDailyTotal As Global.System.Data.DataColumn
+        
+        Private columnWeekTotal As Global.System.Data.DataColumn
+        
+        Private columnRunningTotal As Global.System.Data.DataColumn
+        
+        Private columnDeleted As Global.System.Data.DataColumn
+        
+        Private columnModified As Global.System.Data.DataColumn
+        
+        Private columnInserted As Global.System.Data.DataColumn
+        
+        Private columnptrAccessUser As Global.System.Data.DataColumn
+        
+        Private columnNote As Global.System.Data.DataColumn
+        
+        Private columnStationName As Global.System.Data.DataColumn
+        
+        Private columnptrJob1 As Global.System.Data.DataColumn
+        
+        Private columninptrPrevTrans As Global.System.Data.DataColumn
+        
+        Private columninptrModified As Global.System.Data.DataColumn
+        
+        Private columnDollarAmount As Global.System.Data.DataColumn
+        
+        Private columnNotCurrent As Global.System.Data.DataColumn
+        
+        Private columnTimeAmount As Global.System.Data.DataColumn
+        
+        Private columnModifiedDate As Global.System.Data.DataColumn
+        
+        Private columnLeaveUnSnapped As Global.System.Data.DataColumn
+        
+        Private columnRegularTotal As Global.System.Data.DataColumn
+        
+        Private columnOT1Total As Global.System.Data.DataColumn
+        
+        Private columnOT2Total As Global.System.Data.DataColumn
+        
+        Private columnOT3Total As Global.System.Data.DataColumn
+        
+        Private columnRegularTime As Global.System.Data.DataColumn
+        
+        Private columnOT1 As Global.System.Data.DataColumn
+        
+        Private columnOT2 As Global.System.Data.DataColumn
+        
+        Private columnOT3 As Global.System.Data.DataColumn
+        
+        Private columnIgnore As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tblTransactions"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property idxTransactionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnidxTransaction
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ptrProfileColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnptrProfile
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property StatusColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStatus
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TransDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTransDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CalcAsTransDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCalcAsTransDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property OnTimeStatusColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOnTimeStatus
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property OnTimeAmountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOnTimeAmount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SnappedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSnapped
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TransTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTransType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property AutoLunchValueColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAutoLunchValue
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ptrDepartmentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnptrDepartment
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ptrShiftColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnptrShift
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ptrLocationColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnptrLocation
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ptrCompanyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnptrCompany
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TransTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTransTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property OutTransTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOutTransTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DailyTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDailyTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property WeekTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnWeekTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property RunningTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRunningTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DeletedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDeleted
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ModifiedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnModified
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property InsertedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInserted
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ptrAccessUserColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnptrAccessUser
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property NoteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNote
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property StationNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStationName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ptrJob1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnptrJob1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property inptrPrevTransColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columninptrPrevTrans
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property inptrModifiedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columninptrModified
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DollarAmountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDollarAmount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property NotCurrentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNotCurrent
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TimeAmountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTimeAmount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ModifiedDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnModifiedDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property LeaveUnSnappedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLeaveUnSnapped
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property RegularTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRegularTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property OT1TotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOT1Total
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property OT2TotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOT2Total
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property OT3TotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOT3Total
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property RegularTimeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRegularTime
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property OT1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOT1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property OT2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOT2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property OT3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOT3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property IgnoreColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIgnore
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As tblTransactionsRow
+            Get
+                Return CType(Me.Rows(index),tblTransactionsRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event tblTransactionsRowChanging As tblTransactionsRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event tblTransactionsRowChanged As tblTransactionsRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event tblTransactionsRowDeleting As tblTransactionsRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event tblTransactionsRowDeleted As tblTransactionsRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Sub AddtblTransactionsRow(ByVal row As tblTransactionsRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Function AddtblTransactionsRow( _
+                    ByVal idxTransaction As Double,  _
+                    ByVal parenttblProfileRowBytblProfiletblTransactions As tblProfileRow,  _
+                    ByVal Status As Integer,  _
+                    ByVal TransDate As Date,  _
+                    ByVal CalcAsTransDate As Date,  _
+                    ByVal OnTimeStatus As Integer,  _
+                    ByVal OnTimeAmount As Integer,  _
+                    ByVal Snapped As Boolean,  _
+                    ByVal TransType As Short,  _
+                    ByVal AutoLunchValue As Integer,  _
+                    ByVal parenttblDepartmentRowBytblDepartmenttblTransactions As tblDepartmentRow,  _
+                    ByVal parenttblShiftRowBytblShifttblTransactions As tblShiftRow,  _
+                    ByVal ptrLocation As Double,  _
+                    ByVal parenttblCompanyRowBytblCompanytblTransactions As tblCompanyRow,  _
+                    ByVal TransTotal As Integer,  _
+                    ByVal OutTransTotal As Integer,  _
+                    ByVal DailyTotal As Integer,  _
+                    ByVal WeekTotal As Integer,  _
+                    ByVal RunningTotal As Integer,  _
+                    ByVal Deleted As Boolean,  _
+                    ByVal Modified As Boolean,  _
+                    ByVal Inserted As Boolean,  _
+                    ByVal ptrAccessUser As Double,  _
+                    ByVal Note As String,  _
+                    ByVal StationName As String,  _
+                    ByVal ptrJob1 As Double,  _
+                    ByVal inptrPrevTrans As Double,  _
+                    ByVal inptrModified As Double,  _
+                    ByVal DollarAmount As Decimal,  _
+                    ByVal NotCurrent As Boolean,  _
+                    ByVal TimeAmount As Short,  _
+                    ByVal ModifiedDate As Date,  _
+                    ByVal LeaveUnSnapped As Boolean,  _
+                    ByVal RegularTotal As Integer,  _
+                    ByVal OT1Total As Integer,  _
+                    ByVal OT2Total As Integer,  _
+                    ByVal OT3Total As Integer,  _
+                    ByVal RegularTime As Integer,  _
+                    ByVal OT1 As Integer,  _
+                    ByVal OT2 As Integer,  _
+                    ByVal OT3 As Integer,  _
+                    ByVal Ignore As Boolean) As tblTransactionsRow
+            Dim rowtblTransactionsRow As tblTransactionsRow = CType(Me.NewRow,tblTransactionsRow)
+            Dim columnValuesArray() As Object = New Object() {idxTransaction, Nothing, Status, TransDate, CalcAsTransDate, OnTimeStatus, OnTimeAmount, Snapped, TransType, AutoLunchValue, Nothing, Nothing, ptrLocation, Nothing, TransTotal, OutTransTotal, DailyTotal, WeekTotal, RunningTotal, Deleted, Modified, Inserted, ptrAccessUser, Note, StationName, ptrJob1, inptrPrevTrans, inptrModified, DollarAmount, NotCurrent, TimeAmount, ModifiedDate, LeaveUnSnapped, RegularTotal, OT1Total, OT2Total, OT3Total, RegularTime, OT1, OT2, OT3, Ignore}
+            If (Not (parenttblProfileRowBytblProfiletblTransactions) Is Nothing) Then
+                columnValuesArray(1) = parenttblProfileRowBytblProfiletblTransactions(0)
+            End If
+            If (Not (parenttblDepartmentRowBytblDepartmenttblTransactions) Is Nothing) Then
+                columnValuesArray(10) = parenttblDepartmentRowBytblDepartmenttblTransactions(0)
+            End If
+            If (Not (parenttblShiftRowBytblShifttblTransactions) Is Nothing) Then
+                columnValuesArray(11) = parenttblShiftRowBytblShifttblTransactions(0)
+            End If
+            If (Not (parenttblCompanyRowBytblCompanytblTransactions) Is Nothing) Then
+                columnValuesArray(13) = parenttblCompanyRowBytblCompanytblTransactions(0)
+            End If
+            rowtblTransactionsRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowtblTransactionsRow)
+            Return rowtblTransactionsRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function FindByidxTransaction(ByVal idxTransaction As Double) As tblTransactionsRow
+            Return CType(Me.Rows.Find(New Object() {idxTransaction}),tblTransactionsRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As tblTransactionsDataTable = CType(MyBase.Clone,tblTransactionsDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New tblTransactionsDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnidxTransaction = MyBase.Columns("idxTransaction")
+            Me.columnptrProfile = MyBase.Columns("ptrProfile")
+            Me.columnStatus = MyBase.Columns("Status")
+            Me.columnTransDate = MyBase.Columns("TransDate")
+            Me.columnCalcAsTransDate = MyBase.Columns("CalcAsTransDate")
+            Me.columnOnTimeStatus = MyBase.Columns("OnTimeStatus")
+            Me.columnOnTimeAmount = MyBase.Columns("OnTimeAmount")
+            Me.columnSnapped = MyBase.Columns("Snapped")
+            Me.columnTransType = MyBase.Columns("TransType")
+            Me.columnAutoLunchValue = MyBase.Columns("AutoLunchValue")
+            Me.columnptrDepartment = MyBase.Columns("ptrDepartment")
+            Me.columnptrShift = MyBase.Columns("ptrShift")
+            Me.columnptrLocation = MyBase.Columns("ptrLocation")
+            Me.columnptrCompany = MyBase.Columns("ptrCompany")
+            Me.columnTransTotal = MyBase.Columns("TransTotal")
+            Me.columnOutTransTotal = MyBase.Columns("OutTransTotal")
+            Me.columnDailyTotal = MyBase.Columns("DailyTotal")
+            Me.columnWeekTotal = MyBase.Columns("WeekTotal")
+            Me.columnRunningTotal = MyBase.Columns("RunningTotal")
+            Me.columnDeleted = MyBase.Columns("Deleted")
+            Me.columnModified = MyBase.Columns("Modified")
+            Me.columnInserted = MyBase.Columns("Inserted")
+            Me.columnptrAccessUser = MyBase.Columns("ptrAccessUser")
+            Me.columnNote = MyBase.Columns("Note")
+            Me.columnStationName = MyBase.Columns("StationName")
+            Me.columnptrJob1 = MyBase.Columns("ptrJob1")
+            Me.columninptrPrevTrans = MyBase.Columns("inptrPrevTrans")
+            Me.columninptrModified = MyBase.Columns("inptrModified")
+            Me.columnDollarAmount = MyBase.Columns("DollarAmount")
+            Me.columnNotCurrent = MyBase.Columns("NotCurrent")
+            Me.columnTimeAmount = MyBase.Columns("TimeAmount")
+            Me.columnModifiedDate = MyBase.Columns("ModifiedDate")
+            Me.columnLeaveUnSnapped = MyBase.Columns("LeaveUnSnapped")
+            Me.columnRegularTotal = MyBase.Columns("RegularTotal")
+            Me.columnOT1Total = MyBase.Columns("OT1Total")
+            Me.columnOT2Total = MyBase.Columns("OT2Total")
+            Me.columnOT3Total = MyBase.Columns("OT3Total")
+            Me.columnRegularTime = MyBase.Columns("RegularTime")
+            Me.columnOT1 = MyBase.Columns("OT1")
+            Me.columnOT2 = MyBase.Columns("OT2")
+            Me.columnOT3 = MyBase.Columns("OT3")
+            Me.columnIgnore = MyBase.Columns("Ignore")
+        End Sub
+    End Class
+    
 End Class

@@ -562,6 +562,271 @@ Partial Public Class dsTPData
             End Set
         End Property
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayDate7() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayDate7Column),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayDate7' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayDate7Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayRate7() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayRate7Column),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayRate7' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayRate7Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayHours7() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayHours7Column),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayHours7' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayHours7Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayComment7() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayComment7Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayComment7' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayComment7Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayDate8() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayDate8Column),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayDate8' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayDate8Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayRate8() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayRate8Column),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayRate8' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayRate8Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayHours8() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayHours8Column),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayHours8' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayHours8Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayComment8() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayComment8Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayComment8' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayComment8Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayDate9() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayDate9Column),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayDate9' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayDate9Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayRate9() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayRate9Column),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayRate9' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayRate9Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayHours9() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayHours9Column),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayHours9' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayHours9Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayComment9() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayComment9Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayComment9' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayComment9Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayDate10() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayDate10Column),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayDate10' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayDate10Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayRate10() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayRate10Column),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayRate10' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayRate10Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayHours10() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayHours10Column),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayHours10' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayHours10Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OtherDayComment10() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.OtherDayComment10Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDayComment10' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.OtherDayComment10Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property SortPriority() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblOvertime.SortPriorityColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SortPriority' in table 'tblOvertime' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblOvertime.SortPriorityColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function GettblPayTypeRows() As tblPayTypeRow()
+            If (Me.Table.ChildRelations("tblOvertimetblPayType") Is Nothing) Then
+                Return New tblPayTypeRow(-1) {}
+            Else
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("tblOvertimetblPayType")),tblPayTypeRow())
+            End If
+        End Function
+        
     End Class
     
 End Class

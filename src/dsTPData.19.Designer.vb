@@ -576,6 +576,81 @@ Partial Public Class dsTPData
             End Set
         End Property
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ExtractedTimePeriod() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblSystem.ExtractedTimePeriodColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ExtractedTimePeriod' in table 'tblSystem' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblSystem.ExtractedTimePeriodColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NeedsToBeCalculated() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblSystem.NeedsToBeCalculatedColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NeedsToBeCalculated' in table 'tblSystem' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblSystem.NeedsToBeCalculatedColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property SupportRegistration() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblSystem.SupportRegistrationColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SupportRegistration' in table 'tblSystem' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblSystem.SupportRegistrationColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property SuppressVetroWizard() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblSystem.SuppressVetroWizardColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SuppressVetroWizard' in table 'tblSystem' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblSystem.SuppressVetroWizardColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property SuppressSalaryInsert() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblSystem.SuppressSalaryInsertColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SuppressSalaryInsert' in table 'tblSystem' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblSystem.SuppressSalaryInsertColumn) = value
+            End Set
+        End Property
+        
     End Class
     
 End Class
