@@ -211,8 +211,9 @@ Public Module tpASCIIFileMod
 		Dim s As System.IO.StreamReader
 
 		Try
-			' Files are read as UTF-7. Any error is swallowed and the function returns Nothing.
-			s = New System.IO.StreamReader(FileName, System.Text.Encoding.UTF7)
+			' Files are read in the system ANSI code page that tpPutTrans and tpWriteFile write, or
+			' as the byte order mark says. Any error is swallowed and the function returns Nothing.
+			s = New System.IO.StreamReader(FileName, System.Text.Encoding.Default)
 			Try
 				tpReadFile = s.ReadToEnd
 				s.Close()
@@ -231,7 +232,7 @@ Public Module tpASCIIFileMod
 		Dim e As Exception
 
 		' Overwrites the whole file.
-		st = New System.IO.StreamWriter(FileName)
+		st = New System.IO.StreamWriter(FileName, False, System.Text.Encoding.Default)
 		st.NewLine = vbCrLf
 
 		Try
@@ -376,7 +377,7 @@ Public Module tpASCIIFileMod
 		Dim Recs() As String
 		Dim R As String
 
-		Recs = Split(tpReadFile(tpCommonMod.tpDataPath.Root & "\Trans\" & "Trans.trn"), vbCrLf)
+		Recs = Split(tpReadFile(FileName), vbCrLf)
 
 		If RN = -1 Then
 			If Recs.GetUpperBound(0) = 0 Then

@@ -48,6 +48,12 @@ Public Class tpASCIIFileModTests
         Assert.Equal("HEADER", Lines(0))
         Assert.Equal(EmpLine("0002", "Mary Jones", "00000056CD78"), Lines(3))
         Assert.Equal("Jane Doe       ", tpGetEmpRec(FileName, 2).Name)
+
+        ' A plus sign and an accented letter are read as written, and later fields keep their places.
+        WriteLines("Employee.int", "HEADER", "1", EmpLine("0003", "José+Ana", "00000090EF12"))
+        ER = tpGetEmpRec(FileName, 2)
+        Assert.Equal("José+Ana       ", ER.Name)
+        Assert.Equal("0007", ER.WCC)
     End Sub
 
     <Fact>
@@ -167,6 +173,13 @@ Public Class tpASCIIFileModTests
         RN = -1
         Assert.Equal("08:05", tpGetTrans(FileName, RN).Time)
         Assert.Equal(1, RN)
+
+        ' Another transaction file is read from the name given.
+        Dim Other As String = Path.Combine(Root, "Trans", "Week.trn")
+        Assert.True(tpPutTrans(Trans("0003", "10:30"), Other, -1))
+        RN = -1
+        Assert.Equal("0003", tpGetTrans(Other, RN).ID)
+        Assert.Equal(0, RN)
     End Sub
 
     <Fact>
